@@ -411,16 +411,16 @@ namespace AxFLPGRFLib
 		/// unchanged.
 		/// </summary>
 		internal void RaiseOnClickEvent(object sender, System.EventArgs e) {
-			if (a != null) {
-				a(sender, e);
+			if (clickHandler != null) {
+				clickHandler(sender, e);
 			}
 		}
 		#endregion OnClickEvent
 
 		#region OnDblClickEvent
 		internal void RaiseOnDblClick(object sender, System.EventArgs e) {
-			if (b != null) {
-				b(sender, e);
+			if (dblClickHandler != null) {
+				dblClickHandler(sender, e);
 			}
 		}
 		#endregion OnDblClickEvent
@@ -431,152 +431,152 @@ namespace AxFLPGRFLib
 		/// cancelDisplay, is visible to whatever built and holds that object.
 		/// </summary>
 		internal void RaiseOnError(object sender, _DFlpGrfEvents_ErrorEvent e) {
-			if (c != null) {
-				c(sender, e);
+			if (errorHandler != null) {
+				errorHandler(sender, e);
 			}
 		}
 		#endregion OnErrorEvent
 
 		#region OnKeyDownEvent
 		internal void RaiseOnKeyDownEvent(object sender, _DFlpGrfEvents_KeyDownEvent e) {
-			if (d != null) {
-				d(sender, e);
+			if (keyDownHandler != null) {
+				keyDownHandler(sender, e);
 			}
 		}
 		#endregion OnKeyDownEvent
 
 		#region OnKeyPressEvent
 		internal void RaiseOnKeyPressEvent(object sender, _DFlpGrfEvents_KeyPressEvent e) {
-			if (f != null) {
-				f(sender, e);
+			if (keyPressHandler != null) {
+				keyPressHandler(sender, e);
 			}
 		}
 		#endregion OnKeyPressEvent
 
 		#region OnKeyUpEvent
 		internal void RaiseOnKeyUpEvent(object sender, _DFlpGrfEvents_KeyUpEvent e) {
-			if (g != null) {
-				g(sender, e);
+			if (keyUpHandler != null) {
+				keyUpHandler(sender, e);
 			}
 		}
 		#endregion OnKeyUpEvent
 
 		#region OnMouseDownEvent
 		internal void RaiseOnMouseDownEvent(object sender, _DFlpGrfEvents_MouseDownEvent e) {
-			if (h != null) {
-				h(sender, e);
+			if (mouseDownHandler != null) {
+				mouseDownHandler(sender, e);
 			}
 		}
 		#endregion OnMouseDownEvent
 
 		#region OnMouseMoveEvent
 		internal void RaiseOnMouseMoveEvent(object sender, _DFlpGrfEvents_MouseMoveEvent e) {
-			if (i != null) {
-				i(sender, e);
+			if (mouseMoveHandler != null) {
+				mouseMoveHandler(sender, e);
 			}
 		}
 		#endregion OnMouseMoveEvent
 
 		#region OnMouseUpEvent
 		internal void RaiseOnMouseUpEvent(object sender, _DFlpGrfEvents_MouseUpEvent e) {
-			if (j != null) {
-				j(sender, e);
+			if (mouseUpHandler != null) {
+				mouseUpHandler(sender, e);
 			}
 		}
 		#endregion OnMouseUpEvent
 
 		#region OnMouseDrawPercent
 		internal void RaiseOnMouseDrawPercent(object sender, _DFlpGrfEvents_MouseDrawPercentEvent e) {
-			if (k != null) {
-				k(sender, e);
+			if (mouseDrawPercentHandler != null) {
+				mouseDrawPercentHandler(sender, e);
 			}
 		}
 		#endregion OnMouseDrawPercent
 
 		#region OnMouseDrawScale
 		internal void RaiseOnMouseDrawScale(object sender, _DFlpGrfEvents_MouseDrawScaleEvent e) {
-			if (l != null) {
-				l(sender, e);
+			if (mouseDrawScaleHandler != null) {
+				mouseDrawScaleHandler(sender, e);
 			}
 		}
 		#endregion OnMouseDrawScale
 
 		#region OnPassLabel
 		internal void RaiseOnPassLabel(object sender, _DFlpGrfEvents_PassLabelEvent e) {
-			if (m != null) {
-				m(sender, e);
+			if (passLabelHandler != null) {
+				passLabelHandler(sender, e);
 			}
 		}
 		#endregion OnPassLabel
 
 		#region OnMouseDrawPoint
 		internal void RaiseOnMouseDrawPoint(object sender, _DFlpGrfEvents_MouseDrawPointEvent e) {
-			if (n != null) {
-				n(sender, e);
+			if (mouseDrawPointHandler != null) {
+				mouseDrawPointHandler(sender, e);
 			}
 		}
 		#endregion OnMouseDrawPoint
 
 		#region OnGraphPercentComplete
 		internal void RaiseOnGraphPercentComplete(object sender, _DFlpGrfEvents_GraphPercentCompleteEvent e) {
-			if (o != null) {
-				o(sender, e);
+			if (graphPercentCompleteHandler != null) {
+				graphPercentCompleteHandler(sender, e);
 			}
 		}
 		#endregion OnGraphPercentComplete
 
 		#region OnTooltipOnObject
 		internal void RaiseOnTooltipOnObject(object sender, _DFlpGrfEvents_TooltipOnObjectEvent e) {
-			if (p != null) {
-				p(sender, e);
+			if (tooltipOnObjectHandler != null) {
+				tooltipOnObjectHandler(sender, e);
 			}
 		}
 		#endregion OnTooltipOnObject
 
 		#region OnTooltipOnData
 		internal void RaiseOnTooltipOnData(object sender, _DFlpGrfEvents_TooltipOnDataEvent e) {
-			if (q != null) {
-				q(sender, e);
+			if (tooltipOnDataHandler != null) {
+				tooltipOnDataHandler(sender, e);
 			}
 		}
 		#endregion OnTooltipOnData
 
 		#region OnFoundData
 		internal void RaiseOnFoundData(object sender, _DFlpGrfEvents_FoundDataEvent e) {
-			if (r != null) {
-				r(sender, e);
+			if (foundDataHandler != null) {
+				foundDataHandler(sender, e);
 			}
 		}
 		#endregion OnFoundData
 
 		#region OnFoundObject
 		internal void RaiseOnFoundObject(object sender, _DFlpGrfEvents_FoundObjectEvent e) {
-			if (s != null) {
-				s(sender, e);
+			if (foundObjectHandler != null) {
+				foundObjectHandler(sender, e);
 			}
 		}
 		#endregion OnFoundObject
 
 		#region OnMouseMoveData
 		internal void RaiseOnMouseMoveData(object sender, _DFlpGrfEvents_MouseMoveDataEvent e) {
-			if (t != null) {
-				t(sender, e);
+			if (mouseMoveDataHandler != null) {
+				mouseMoveDataHandler(sender, e);
 			}
 		}
 		#endregion OnMouseMoveData
 
 		#region OnOLEDragDrop
 		internal void RaiseOnOLEDragDrop(object sender, _DFlpGrfEvents_OLEDragDropEvent e) {
-			if (u != null) {
-				u(sender, e);
+			if (oleDragDropHandler != null) {
+				oleDragDropHandler(sender, e);
 			}
 		}
 		#endregion OnOLEDragDrop
 
 		#region OnOLEDragOver
 		internal void RaiseOnOLEDragOver(object sender, _DFlpGrfEvents_OLEDragOverEvent e) {
-			if (v != null) {
-				v(sender, e);
+			if (oleDragOverHandler != null) {
+				oleDragOverHandler(sender, e);
 			}
 		}
 		#endregion OnOLEDragOver

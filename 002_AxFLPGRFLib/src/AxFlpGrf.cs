@@ -52,6 +52,30 @@ namespace AxFLPGRFLib
         private _DFlpGrfEvents_OLEDragDropEventHandler oleDragDropHandler;
         private _DFlpGrfEvents_OLEDragOverEventHandler oleDragOverHandler;
         /// <summary>
+        /// The public events add to and remove from the fields above; the RaiseOn methods call them.
+        /// </summary>
+        public event EventHandler ClickEvent { add { clickHandler += value; } remove { clickHandler -= value; } }
+        public event EventHandler DblClick { add { dblClickHandler += value; } remove { dblClickHandler -= value; } }
+        public event _DFlpGrfEvents_ErrorEventHandler Error { add { errorHandler += value; } remove { errorHandler -= value; } }
+        public event _DFlpGrfEvents_KeyDownEventHandler KeyDownEvent { add { keyDownHandler += value; } remove { keyDownHandler -= value; } }
+        public event _DFlpGrfEvents_KeyPressEventHandler KeyPressEvent { add { keyPressHandler += value; } remove { keyPressHandler -= value; } }
+        public event _DFlpGrfEvents_KeyUpEventHandler KeyUpEvent { add { keyUpHandler += value; } remove { keyUpHandler -= value; } }
+        public event _DFlpGrfEvents_MouseDownEventHandler MouseDownEvent { add { mouseDownHandler += value; } remove { mouseDownHandler -= value; } }
+        public event _DFlpGrfEvents_MouseMoveEventHandler MouseMoveEvent { add { mouseMoveHandler += value; } remove { mouseMoveHandler -= value; } }
+        public event _DFlpGrfEvents_MouseUpEventHandler MouseUpEvent { add { mouseUpHandler += value; } remove { mouseUpHandler -= value; } }
+        public event _DFlpGrfEvents_MouseDrawPercentEventHandler MouseDrawPercent { add { mouseDrawPercentHandler += value; } remove { mouseDrawPercentHandler -= value; } }
+        public event _DFlpGrfEvents_MouseDrawScaleEventHandler MouseDrawScale { add { mouseDrawScaleHandler += value; } remove { mouseDrawScaleHandler -= value; } }
+        public event _DFlpGrfEvents_PassLabelEventHandler PassLabel { add { passLabelHandler += value; } remove { passLabelHandler -= value; } }
+        public event _DFlpGrfEvents_MouseDrawPointEventHandler MouseDrawPoint { add { mouseDrawPointHandler += value; } remove { mouseDrawPointHandler -= value; } }
+        public event _DFlpGrfEvents_GraphPercentCompleteEventHandler GraphPercentComplete { add { graphPercentCompleteHandler += value; } remove { graphPercentCompleteHandler -= value; } }
+        public event _DFlpGrfEvents_TooltipOnObjectEventHandler TooltipOnObject { add { tooltipOnObjectHandler += value; } remove { tooltipOnObjectHandler -= value; } }
+        public event _DFlpGrfEvents_TooltipOnDataEventHandler TooltipOnData { add { tooltipOnDataHandler += value; } remove { tooltipOnDataHandler -= value; } }
+        public event _DFlpGrfEvents_FoundDataEventHandler FoundData { add { foundDataHandler += value; } remove { foundDataHandler -= value; } }
+        public event _DFlpGrfEvents_FoundObjectEventHandler FoundObject { add { foundObjectHandler += value; } remove { foundObjectHandler -= value; } }
+        public event _DFlpGrfEvents_MouseMoveDataEventHandler MouseMoveData { add { mouseMoveDataHandler += value; } remove { mouseMoveDataHandler -= value; } }
+        public event _DFlpGrfEvents_OLEDragDropEventHandler OLEDragDrop { add { oleDragDropHandler += value; } remove { oleDragDropHandler -= value; } }
+        public event _DFlpGrfEvents_OLEDragOverEventHandler OLEDragOver { add { oleDragOverHandler += value; } remove { oleDragOverHandler -= value; } }
+        /// <summary>
         /// The CLSID passed to AxHost must be the same as the one in the ClsidAttribute on the
         /// class. AxHost uses it to create the ActiveX object, so a mismatch would load a different
         /// control or fail.
