@@ -112,7 +112,8 @@ Public Class UpdaterTests
             Assert.False(form.ShallIDownloadTheLatestBinaries("8.0.x", "8.0.2", False))
             Assert.False(form.ShallIDownloadTheLatestBinaries("8.0.1", "8.0.x", False))
             Assert.True(form.ShallIDownloadTheLatestBinaries("8.0.1", "8.0.2", False))
-            Assert.Equal({"Ihre Version ist aktuell", "Falsche Version", "Falsche lokale Versionsnummer", "Falsche aktuelle Versionsnummer"}, boxes.Texts)
+            Assert.False(form.ShallIDownloadTheLatestBinaries("8.0.1", "8.0.2", True))
+            Assert.Equal({"Ihre Version ist aktuell", "Falsche Version", "Falsche lokale Versionsnummer", "Falsche aktuelle Versionsnummer", "Neue Version verfügbar, Update herunterladen?"}, boxes.Texts)
         End Using
     End Sub
 
