@@ -233,12 +233,19 @@ Public Class frm_update
         Return True
     End Function
     Private Sub downloader_completed(ByVal eventSender As Object, ByVal eventArgs As AsyncCompletedEventArgs) Handles downloader.DownloadFileCompleted
-        If (success = True) Then
+        If (success = True And eventArgs.Error Is Nothing) Then
             If IO.File.Exists("_" & zipFilePath) Then
                 If (ZipFile.IsZipFile("_" & zipFilePath)) Then
-                    Dim myZip As New ZipFile("_" & zipFilePath)
-                    myZip.ExtractAll(Application.StartupPath, ExtractExistingFileAction.OverwriteSilently)
-                    myZip.Dispose()
+                    Try
+                        Using myZip As New ZipFile("_" & zipFilePath)
+                            myZip.ExtractAll(Application.StartupPath, ExtractExistingFileAction.OverwriteSilently)
+                        End Using
+                    Catch ex As Exception
+                        delFile("_" & zipFilePath)
+                        btn_update.Enabled = True
+                        MessageBox.Show(ex.Message)
+                        Return
+                    End Try
                     delFile("_" & zipFilePath)
 
                     MessageBox.Show(modTranslation.ü_kt("Update erfolgreich abgeschlossen"))

@@ -3,7 +3,7 @@ Imports System.Net.Sockets
 
 ''' <summary>
 ''' A local HTTP server for the tests: answers HEAD and GET with the bytes of the paths it is given,
-''' and 404 for any other path.
+''' and 404 for any other path. A path given Nothing is found by HEAD, but GET fails with 500.
 ''' </summary>
 Friend Class UpdateServer
     Implements IDisposable
@@ -30,6 +30,9 @@ Friend Class UpdateServer
         Dim body As Byte() = Nothing
         If Not files.TryGetValue(context.Request.Url.AbsolutePath, body) Then
             context.Response.StatusCode = 404
+            body = New Byte() {}
+        ElseIf body Is Nothing Then
+            If context.Request.HttpMethod <> "HEAD" Then context.Response.StatusCode = 500
             body = New Byte() {}
         End If
         context.Response.ContentLength64 = body.Length

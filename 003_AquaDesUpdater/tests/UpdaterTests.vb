@@ -82,6 +82,14 @@ Public Class UpdaterTests
         Assert.False(File.Exists("version.txt"))
     End Sub
 
+    <Fact>
+    Public Sub UpdateReportsADownloadThatFailsAndKeepsVersionTxt()
+        Dim boxes = Update(Nothing)
+        Assert.Equal({"Update nicht abgeschlossen"}, boxes)
+        Assert.False(File.Exists("_bin.zip"))
+        Assert.True(File.Exists("version.txt"))
+    End Sub
+
     ''' <summary>
     ''' Presses "Jetzt aktualisieren" against a local server that offers version 8.0.2 with the
     ''' given bin.zip, and returns the texts of the message boxes that the update showed.
