@@ -29,122 +29,122 @@ namespace FLPGRFLib
     /// The ref arguments are passed straight through, so values the delegate writes go back to the
     /// control.
     /// </summary>
-    public void Error (short a, ref string b, int c, string d, string e, int f, ref bool g)
+    public void Error (short Number, ref string Description, int Scode, string Source, string HelpFile, int HelpContext, ref bool CancelDisplay)
     {
       if (m_ErrorDelegate != null) {
-        m_ErrorDelegate(a, ref b, c, d, e, f, ref g);
+        m_ErrorDelegate(Number, ref Description, Scode, Source, HelpFile, HelpContext, ref CancelDisplay);
           return;
       }
     }
-    public void KeyDown (ref short a, short b)
+    public void KeyDown (ref short KeyCode, short Shift)
     {
       if (m_KeyDownDelegate != null) {
-        m_KeyDownDelegate(ref a, b);
+        m_KeyDownDelegate(ref KeyCode, Shift);
           return;
       }
     }
-    public void KeyPress (ref short a)
+    public void KeyPress (ref short KeyAscii)
     {
       if (m_KeyPressDelegate != null) {
-        m_KeyPressDelegate(ref a);
+        m_KeyPressDelegate(ref KeyAscii);
           return;
       }
     }
-    public void KeyUp (ref short a, short b)
+    public void KeyUp (ref short KeyCode, short Shift)
     {
       if (m_KeyUpDelegate != null) {
-        m_KeyUpDelegate(ref a, b);
+        m_KeyUpDelegate(ref KeyCode, Shift);
           return;
       }
     }
-    public void MouseDown (short a, short b, int c, int d)
+    public void MouseDown (short button, short Shift, int x, int y)
     {
       if (m_MouseDownDelegate != null) {
-        m_MouseDownDelegate(a, b, c, d);
+        m_MouseDownDelegate(button, Shift, x, y);
           return;
       }
     }
-    public void MouseMove (short a, short b, int c, int d)
+    public void MouseMove (short button, short Shift, int x, int y)
     {
       if (m_MouseMoveDelegate != null) {
-        m_MouseMoveDelegate(a, b, c, d);
+        m_MouseMoveDelegate(button, Shift, x, y);
           return;
       }
     }
-    public void MouseUp (short a, short b, int c, int d)
+    public void MouseUp (short button, short Shift, int x, int y)
     {
       if (m_MouseUpDelegate != null) {
-        m_MouseUpDelegate(a, b, c, d);
+        m_MouseUpDelegate(button, Shift, x, y);
           return;
       }
     }
-    public void MouseDrawPercent (short a, double b, double c, double d, double e)
+    public void MouseDrawPercent (short ObjectType, double x1, double y1, double x2, double y2)
     {
       if (m_MouseDrawPercentDelegate != null) {
-        m_MouseDrawPercentDelegate(a, b, c, d, e);
+        m_MouseDrawPercentDelegate(ObjectType, x1, y1, x2, y2);
           return;
       }
     }
-    public void MouseDrawScale (short a, double b, double c, double d, double e, double f, double g)
+    public void MouseDrawScale (short ObjectType, double xLower, double xUpper, double y1Lower, double y1Upper, double y2Lower, double y2Upper)
     {
       if (m_MouseDrawScaleDelegate != null) {
-        m_MouseDrawScaleDelegate(a, b, c, d, e, f, g);
+        m_MouseDrawScaleDelegate(ObjectType, xLower, xUpper, y1Lower, y1Upper, y2Lower, y2Upper);
           return;
       }
     }
-    public void PassLabel (short a, int b, int c, string d)
+    public void PassLabel (short Source, int row, int Column, string Label)
     {
       if (m_PassLabelDelegate != null) {
-        m_PassLabelDelegate(a, b, c, d);
+        m_PassLabelDelegate(Source, row, Column, Label);
           return;
       }
     }
-    public void MouseDrawPoint (short a, double b, double c, double d)
+    public void MouseDrawPoint (short ObjectType, double xAxisValue, double y1AxisValue, double y2AxisValue)
     {
       if (m_MouseDrawPointDelegate != null) {
-        m_MouseDrawPointDelegate(a, b, c, d);
+        m_MouseDrawPointDelegate(ObjectType, xAxisValue, y1AxisValue, y2AxisValue);
           return;
       }
     }
-    public void GraphPercentComplete (short a)
+    public void GraphPercentComplete (short Percent)
     {
       if (m_GraphPercentCompleteDelegate != null) {
-        m_GraphPercentCompleteDelegate(a);
+        m_GraphPercentCompleteDelegate(Percent);
           return;
       }
     }
-    public void TooltipOnObject (short a, short b, short c, short d, string e)
+    public void TooltipOnObject (short GraphSource, short ObjectType, short ObjectNumber, short ObjectRef, string TooltipText)
     {
       if (m_TooltipOnObjectDelegate != null) {
-        m_TooltipOnObjectDelegate(a, b, c, d, e);
+        m_TooltipOnObjectDelegate(GraphSource, ObjectType, ObjectNumber, ObjectRef, TooltipText);
           return;
       }
     }
-    public void TooltipOnData (short a, short b, short c, int d, string e)
+    public void TooltipOnData (short GraphSource, short DataClass, short DataColumn, int DataRow, string TooltipText)
     {
       if (m_TooltipOnDataDelegate != null) {
-        m_TooltipOnDataDelegate(a, b, c, d, e);
+        m_TooltipOnDataDelegate(GraphSource, DataClass, DataColumn, DataRow, TooltipText);
           return;
       }
     }
-    public void FoundData (short a, short b, short c, int d, short e)
+    public void FoundData (short DataSource, short DataClass, short DataColumn, int DataRow, short button)
     {
       if (m_FoundDataDelegate != null) {
-        m_FoundDataDelegate(a, b, c, d, e);
+        m_FoundDataDelegate(DataSource, DataClass, DataColumn, DataRow, button);
           return;
       }
     }
-    public void FoundObject (short a, short b, short c, short d, short e)
+    public void FoundObject (short ObjectSource, short ObjectClass, short ObjectNumber, short ObjectRef, short button)
     {
       if (m_FoundObjectDelegate != null) {
-        m_FoundObjectDelegate(a, b, c, d, e);
+        m_FoundObjectDelegate(ObjectSource, ObjectClass, ObjectNumber, ObjectRef, button);
           return;
       }
     }
-    public void MouseMoveData (short a, short b, int c, double d, double e, double f, double g, double h, double i)
+    public void MouseMoveData (short DataClass, short DataColumn, int DataRow, double xScaleStart, double y1ScaleStart, double y2ScaleStart, double xScaleEnd, double y1ScaleEnd, double y2ScaleEnd)
     {
       if (m_MouseMoveDataDelegate != null) {
-        m_MouseMoveDataDelegate(a, b, c, d, e, f, g, h, i);
+        m_MouseMoveDataDelegate(DataClass, DataColumn, DataRow, xScaleStart, y1ScaleStart, y2ScaleStart, xScaleEnd, y1ScaleEnd, y2ScaleEnd);
           return;
       }
     }
@@ -152,17 +152,17 @@ namespace FLPGRFLib
     /// Parameter order must match the interface: data, effect, button, shift, x, y, class, row or
     /// number, and column or axis.
     /// </summary>
-    public void OLEDragDrop (object a, int b, short c, short d, int e, int f, short g, int h, short i)
+    public void OLEDragDrop (object Data, int Effect, short button, short Shift, int x, int y, short Class, int Row_or_Number, short Column_or_Axis)
     {
       if (m_OLEDragDropDelegate != null) {
-        m_OLEDragDropDelegate(a, b, c, d, e, f, g, h, i);
+        m_OLEDragDropDelegate(Data, Effect, button, Shift, x, y, Class, Row_or_Number, Column_or_Axis);
           return;
       }
     }
-    public void OLEDragOver (object a, int b, short c, short d, int e, int f, short g)
+    public void OLEDragOver (object Data, int Effect, short button, short Shift, int x, int y, short State)
     {
       if (m_OLEDragOverDelegate != null) {
-        m_OLEDragOverDelegate(a, b, c, d, e, f, g);
+        m_OLEDragOverDelegate(Data, Effect, button, Shift, x, y, State);
           return;
       }
     }
