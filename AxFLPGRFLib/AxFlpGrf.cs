@@ -99,11 +99,10 @@ namespace AxFLPGRFLib
         {
             get
             {
-                // The cast to object makes this a plain reference test on the COM interface. Every
-                // accessor of this kind throws InvalidActiveXStateException instead of returning a
-                // default, so callers must not touch these properties before the ActiveX instance
-                // is attached or after it is gone.
-                if (((object)(ocx)) == null)
+                // Every accessor of this kind throws InvalidActiveXStateException instead of
+                // returning a default, so callers must not touch these properties before the
+                // ActiveX instance is attached or after it is gone.
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("Axis", ActiveXInvokeKind.PropertyGet);
                 }
@@ -111,7 +110,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("Axis", ActiveXInvokeKind.PropertySet);
                 }
@@ -125,7 +124,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisAdjust", ActiveXInvokeKind.PropertyGet);
                 }
@@ -133,7 +132,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisAdjust", ActiveXInvokeKind.PropertySet);
                 }
@@ -147,7 +146,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisAdjustEvenSpace", ActiveXInvokeKind.PropertyGet);
                 }
@@ -155,7 +154,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisAdjustEvenSpace", ActiveXInvokeKind.PropertySet);
                 }
@@ -169,7 +168,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisAsPercent", ActiveXInvokeKind.PropertyGet);
                 }
@@ -177,7 +176,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisAsPercent", ActiveXInvokeKind.PropertySet);
                 }
@@ -191,7 +190,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisBarBaseValue", ActiveXInvokeKind.PropertyGet);
                 }
@@ -199,7 +198,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisBarBaseValue", ActiveXInvokeKind.PropertySet);
                 }
@@ -213,7 +212,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisBarBase", ActiveXInvokeKind.PropertyGet);
                 }
@@ -221,7 +220,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisBarBase", ActiveXInvokeKind.PropertySet);
                 }
@@ -237,7 +236,7 @@ namespace AxFLPGRFLib
             // does is decided by the ActiveX control, not by this wrapper.
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisDecimalSeparator", ActiveXInvokeKind.PropertyGet);
                 }
@@ -245,7 +244,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisDecimalSeparator", ActiveXInvokeKind.PropertySet);
                 }
@@ -259,7 +258,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisGrid", ActiveXInvokeKind.PropertyGet);
                 }
@@ -267,7 +266,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisGrid", ActiveXInvokeKind.PropertySet);
                 }
@@ -286,7 +285,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisGridColor", ActiveXInvokeKind.PropertyGet);
                 }
@@ -297,7 +296,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisGridColor", ActiveXInvokeKind.PropertySet);
                 }
@@ -313,7 +312,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisGone", ActiveXInvokeKind.PropertyGet);
                 }
@@ -321,7 +320,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisGone", ActiveXInvokeKind.PropertySet);
                 }
@@ -335,7 +334,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisGridPattern", ActiveXInvokeKind.PropertyGet);
                 }
@@ -343,7 +342,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisGridPattern", ActiveXInvokeKind.PropertySet);
                 }
@@ -357,7 +356,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTitleDistance", ActiveXInvokeKind.PropertyGet);
                 }
@@ -365,7 +364,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTitleDistance", ActiveXInvokeKind.PropertySet);
                 }
@@ -379,7 +378,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisLog", ActiveXInvokeKind.PropertyGet);
                 }
@@ -387,7 +386,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisLog", ActiveXInvokeKind.PropertySet);
                 }
@@ -401,7 +400,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisReverse", ActiveXInvokeKind.PropertyGet);
                 }
@@ -409,7 +408,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisReverse", ActiveXInvokeKind.PropertySet);
                 }
@@ -424,7 +423,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleBackColor", ActiveXInvokeKind.PropertyGet);
                 }
@@ -432,7 +431,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleBackColor", ActiveXInvokeKind.PropertySet);
                 }
@@ -447,7 +446,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleColor", ActiveXInvokeKind.PropertyGet);
                 }
@@ -455,7 +454,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleColor", ActiveXInvokeKind.PropertySet);
                 }
@@ -469,7 +468,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleDec", ActiveXInvokeKind.PropertyGet);
                 }
@@ -477,7 +476,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleDec", ActiveXInvokeKind.PropertySet);
                 }
@@ -491,7 +490,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleFont", ActiveXInvokeKind.PropertyGet);
                 }
@@ -499,7 +498,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleFont", ActiveXInvokeKind.PropertySet);
                 }
@@ -513,7 +512,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleInc", ActiveXInvokeKind.PropertyGet);
                 }
@@ -521,7 +520,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleInc", ActiveXInvokeKind.PropertySet);
                 }
@@ -535,7 +534,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleManual", ActiveXInvokeKind.PropertyGet);
                 }
@@ -543,7 +542,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleManual", ActiveXInvokeKind.PropertySet);
                 }
@@ -557,7 +556,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleMax", ActiveXInvokeKind.PropertyGet);
                 }
@@ -565,7 +564,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleMax", ActiveXInvokeKind.PropertySet);
                 }
@@ -579,7 +578,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleMin", ActiveXInvokeKind.PropertyGet);
                 }
@@ -587,7 +586,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleMin", ActiveXInvokeKind.PropertySet);
                 }
@@ -601,7 +600,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScalePostChar", ActiveXInvokeKind.PropertyGet);
                 }
@@ -609,7 +608,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScalePostChar", ActiveXInvokeKind.PropertySet);
                 }
@@ -623,7 +622,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScalePreChar", ActiveXInvokeKind.PropertyGet);
                 }
@@ -631,7 +630,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScalePreChar", ActiveXInvokeKind.PropertySet);
                 }
@@ -645,7 +644,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleSize", ActiveXInvokeKind.PropertyGet);
                 }
@@ -653,7 +652,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleSize", ActiveXInvokeKind.PropertySet);
                 }
@@ -667,7 +666,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleSkip", ActiveXInvokeKind.PropertyGet);
                 }
@@ -675,7 +674,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisScaleSkip", ActiveXInvokeKind.PropertySet);
                 }
@@ -689,7 +688,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisThousandsSeparator", ActiveXInvokeKind.PropertyGet);
                 }
@@ -697,7 +696,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisThousandsSeparator", ActiveXInvokeKind.PropertySet);
                 }
@@ -711,7 +710,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTickLine", ActiveXInvokeKind.PropertyGet);
                 }
@@ -719,7 +718,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTickLine", ActiveXInvokeKind.PropertySet);
                 }
@@ -733,7 +732,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTicks", ActiveXInvokeKind.PropertyGet);
                 }
@@ -741,7 +740,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTicks", ActiveXInvokeKind.PropertySet);
                 }
@@ -755,7 +754,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTitle", ActiveXInvokeKind.PropertyGet);
                 }
@@ -763,7 +762,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTitle", ActiveXInvokeKind.PropertySet);
                 }
@@ -778,7 +777,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTitleBackColor", ActiveXInvokeKind.PropertyGet);
                 }
@@ -786,7 +785,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTitleBackColor", ActiveXInvokeKind.PropertySet);
                 }
@@ -801,7 +800,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTitleColor", ActiveXInvokeKind.PropertyGet);
                 }
@@ -809,7 +808,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTitleColor", ActiveXInvokeKind.PropertySet);
                 }
@@ -823,7 +822,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTitleFont", ActiveXInvokeKind.PropertyGet);
                 }
@@ -831,7 +830,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("AxisTitleFont", ActiveXInvokeKind.PropertySet);
                 }
@@ -856,7 +855,7 @@ namespace AxFLPGRFLib
                 // reads from the ActiveX object only while PropsValid() holds, and otherwise
                 // returns the value kept by the base control, so the designer and early layout
                 // code can still read it.
-                if (((object)(ocx)) != null && PropsValid())
+                if (ocx != null && PropsValid())
                 {
                     return GetColorFromOleColor(ocx.BackColor);
                 }
@@ -872,7 +871,7 @@ namespace AxFLPGRFLib
                 base.BackColor = value;
                 // Without this null check, setting BackColor before the ActiveX object exists
                 // would fail. The value stored on the base control covers that period.
-                if (((object)(ocx)) != null)
+                if (ocx != null)
                 {
                     ocx.BackColor = GetOleColorFromColor(value);
                 }
@@ -885,7 +884,7 @@ namespace AxFLPGRFLib
         {
             get
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("Column", ActiveXInvokeKind.PropertyGet);
                 }
@@ -893,7 +892,7 @@ namespace AxFLPGRFLib
             }
             set
             {
-                if (((object)(ocx)) == null)
+                if (ocx == null)
                 {
                     throw new InvalidActiveXStateException("Column", ActiveXInvokeKind.PropertySet);
                 }
