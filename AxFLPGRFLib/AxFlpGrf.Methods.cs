@@ -199,7 +199,7 @@ namespace AxFLPGRFLib
                 throw new AxHost.InvalidActiveXStateException("get_ColorTable", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // The control returns an OLE colour value. It is converted to a System.Drawing.Color
-            // here so callers never handle the raw value. The setter at 723, however, still takes
+            // here so callers never handle the raw value. The setter, set_ColorTable, still takes
             // the raw uint, so the two directions are not symmetric.
             return AxHost.GetColorFromOleColor(this.ocx.get_ColorTable(index));
         }
@@ -320,11 +320,11 @@ namespace AxFLPGRFLib
             }
             // The fifth slot stands for the dPI argument of the full overload; removing it would
             // change the argument count the control receives.
-            object[] objArray1 = new object[] { fileName, width, height, interlaced, Missing.Value };
+            object[] args = new object[] { fileName, width, height, interlaced, Missing.Value };
             // The call goes through late binding so that Missing.Value reaches the control as an
             // omitted optional argument, letting it apply its own default for the DPI. The array
-            // must keep the five-argument order of the full overload at 305.
-            return (bool)typeof(_DFlpGrf).InvokeMember("ImageToPNG", BindingFlags.InvokeMethod, null, this.ocx, objArray1);
+            // must keep the five-argument order of the full overload below.
+            return (bool)typeof(_DFlpGrf).InvokeMember("ImageToPNG", BindingFlags.InvokeMethod, null, this.ocx, args);
         }
 
         /// <summary>
@@ -347,11 +347,11 @@ namespace AxFLPGRFLib
                 throw new AxHost.InvalidActiveXStateException("ImageToTransGif", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // The two trailing Missing.Value entries line up with dPI and createPalette in the
-            // overload at 324, so the order must match it.
-            object[] objArray1 = new object[] { fileName, width, height, transparentIndex, Missing.Value, Missing.Value };
+            // overload below, so the order must match it.
+            object[] args = new object[] { fileName, width, height, transparentIndex, Missing.Value, Missing.Value };
             // Late binding is used so that both Missing.Value entries arrive as omitted optional
             // arguments. The control then picks its own dPI and createPalette defaults.
-            return (bool)typeof(_DFlpGrf).InvokeMember("ImageToTransGif", BindingFlags.InvokeMethod, null, this.ocx, objArray1);
+            return (bool)typeof(_DFlpGrf).InvokeMember("ImageToTransGif", BindingFlags.InvokeMethod, null, this.ocx, args);
         }
 
         public virtual bool ImageToTransGif(string fileName, short width, short height, short transparentIndex, object dPI, object createPalette)
@@ -706,11 +706,11 @@ namespace AxFLPGRFLib
             {
                 throw new AxHost.InvalidActiveXStateException("ImageToBinaryGif", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            // The trailing entries line up with dPI and createPalette in the overload at 676.
-            object[] objArray1 = new object[] { width, height, Missing.Value, Missing.Value };
+            // The trailing entries line up with dPI and createPalette in the overload below.
+            object[] args = new object[] { width, height, Missing.Value, Missing.Value };
             // Late binding lets the two Missing.Value entries reach the control as omitted
             // optional arguments, so it uses its own defaults for them.
-            return typeof(_DFlpGrf).InvokeMember("ImageToBinaryGif", BindingFlags.InvokeMethod, null, this.ocx, objArray1);
+            return typeof(_DFlpGrf).InvokeMember("ImageToBinaryGif", BindingFlags.InvokeMethod, null, this.ocx, args);
         }
 
         public virtual object ImageToBinaryGif(short width, short height, object dPI, object createPalette)
@@ -728,11 +728,11 @@ namespace AxFLPGRFLib
             {
                 throw new AxHost.InvalidActiveXStateException("ImageToBinaryPNG", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            // The third slot matches the compression parameter of the overload at 695.
-            object[] objArray1 = new object[] { width, height, Missing.Value };
+            // The third slot matches the compression parameter of the overload below.
+            object[] args = new object[] { width, height, Missing.Value };
             // Late binding lets Missing.Value arrive as an omitted compression argument, so the
             // control applies its default.
-            return typeof(_DFlpGrf).InvokeMember("ImageToBinaryPNG", BindingFlags.InvokeMethod, null, this.ocx, objArray1);
+            return typeof(_DFlpGrf).InvokeMember("ImageToBinaryPNG", BindingFlags.InvokeMethod, null, this.ocx, args);
         }
 
         public virtual object ImageToBinaryPNG(short width, short height, object compression)
@@ -750,10 +750,10 @@ namespace AxFLPGRFLib
             {
                 throw new AxHost.InvalidActiveXStateException("ImageToBinaryTransGif", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            // The trailing entries line up with dPI and createPalette in the overload at 714.
-            object[] objArray1 = new object[] { width, height, transparentIndex, Missing.Value, Missing.Value };
+            // The trailing entries line up with dPI and createPalette in the overload below.
+            object[] args = new object[] { width, height, transparentIndex, Missing.Value, Missing.Value };
             // Late binding lets both Missing.Value entries arrive as omitted optional arguments.
-            return typeof(_DFlpGrf).InvokeMember("ImageToBinaryTransGif", BindingFlags.InvokeMethod, null, this.ocx, objArray1);
+            return typeof(_DFlpGrf).InvokeMember("ImageToBinaryTransGif", BindingFlags.InvokeMethod, null, this.ocx, args);
         }
 
         public virtual object ImageToBinaryTransGif(short width, short height, short transparentIndex, object dPI, object createPalette)

@@ -130,8 +130,7 @@ namespace AxFLPGRFLib
 			// Binding by name is resolved at run time, so renaming or overloading ImageToFile on
 			// the interop interface makes GetMethod return null or throw an ambiguous-match
 			// exception here.
-			Type ocxType = typeof(FLPGRFLib._DFlpGrf);
-			MethodInfo invoker = ocxType.GetMethod("ImageToFile");
+			MethodInfo invoker = typeof(FLPGRFLib._DFlpGrf).GetMethod("ImageToFile");
 
 			// Reflection wraps any exception thrown by the component in a
 			// TargetInvocationException, unlike the five-argument overload, which lets the
@@ -168,10 +167,9 @@ namespace AxFLPGRFLib
 			args[3] = Missing.Value;
 			args[4] = Missing.Value;
 
-			Type ocxType = typeof(FLPGRFLib._DFlpGrf);
 			// The method is looked up by name on the interop interface, so the name string must
 			// stay identical to the interface member.
-			MethodInfo invoker = ocxType.GetMethod("ImageToGif");
+			MethodInfo invoker = typeof(FLPGRFLib._DFlpGrf).GetMethod("ImageToGif");
 
 			// The result is unboxed to bool, so the interface method must keep a bool return type
 			// or this cast throws at run time.
